@@ -55,11 +55,16 @@ Public Class MultiPrintSettingForm
         Else
             PForm.RadioButton2.Checked = True
         End If
-        ' An empty scale shows as 100 in the page dialog.
+        ' An empty scale, or one that is no number or lies outside the dialog's 1 to 1000, shows as
+        ' 100 in the page dialog.
         If INISettings.HScale(tag) = "" Then
             PForm.NumericUpDown1.value = 100
         Else
-            PForm.NumericUpDown1.Value = CDec(INISettings.HScale(tag))
+            Try
+                PForm.NumericUpDown1.Value = CDec(INISettings.HScale(tag))
+            Catch
+                PForm.NumericUpDown1.Value = 100
+            End Try
         End If
         ' HColor "0" and "1" pick RadioButton3 and RadioButton4. Anything else, including empty,
         ' picks RadioButton5.
@@ -86,6 +91,7 @@ Public Class MultiPrintSettingForm
         ' index is handed over before ShowDialog, which blocks until the page dialog closes.
         PForm.index = tag
         PForm.ShowDialog(Me)
+        PForm.Dispose()
         Enabled = True
     End Sub
 

@@ -42,4 +42,17 @@ Public Class PageSettingsTests
         Assert.Equal("1", Ini("Print", "A4PDraftEdge"))
         Assert.Equal("1", Ini("Print", "A0Fit"))
     End Sub
+
+    <Fact>
+    Public Sub PageButton_WithAScaleThatIsNoNumberOrOutOfRange_Shows100()
+        Dim form As MultiPrintSettingForm = OpenForm("[Print]" & vbCrLf & "A0scale=abc" & vbCrLf & "A1scale=2000" & vbCrLf)
+        Dim shown As New List(Of String)
+        For Each button In {form.Button1, form.Button2}
+            WhenShown("ページ設定-", Sub(dialog) shown.Add(dialog.Text & "," & DirectCast(dialog, MultiPrintPageForm).NumericUpDown1.Value))
+            button.PerformClick()
+            Assert.True(form.Enabled)
+        Next
+        Assert.Equal({"ページ設定-[A0],100", "ページ設定-[A1],100"}, shown)
+        form.Close()
+    End Sub
 End Class
