@@ -14,7 +14,7 @@ Public Class MultiPrintSettingForm
     ''' <summary>
     ''' Closes without calling SetIni2, so nothing from this session is written to the INI.
     ''' </summary>
-    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
 
         Me.Close()
 
