@@ -96,9 +96,9 @@ Public Class MultiPrintSettingForm
     End Sub
 
     Private Sub MultiPrintSettingForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim tuki As Integer
+        Dim printerIndex As Integer
         Dim i As Integer
-        Dim srt As String
+        Dim value As String
         ReadSW = False
         ' Any statement in Load that fails is skipped and the next one runs. A missing or
         ' malformed INI value leaves that control at its designer default and does not stop the
@@ -127,11 +127,11 @@ Public Class MultiPrintSettingForm
         DevCombo(5) = ComboBox6
         DevCombo(6) = ComboBox7
         'コンボボックス登録
-        For tuki = 0 To PrinterSettings.InstalledPrinters.Count - 1
+        For printerIndex = 0 To PrinterSettings.InstalledPrinters.Count - 1
             ' UBound(DevCombo) is 7, so i runs 0 to 6 and fills exactly the seven rows assigned
             ' above.
             For i = 0 To UBound(DevCombo) - 1
-                DevCombo(i).Items.Add(PrinterSettings.InstalledPrinters(tuki))
+                DevCombo(i).Items.Add(PrinterSettings.InstalledPrinters(printerIndex))
             Next
         Next
         '初期プリンター設定
@@ -208,54 +208,54 @@ Public Class MultiPrintSettingForm
             TextBox2.Text = Siz(1)
         End If
         '初期拡張設定読み込み
-        srt = INISettings.GetIniString("Option", "PSheet", My.Application.Info.DirectoryPath & "\SetDefault.ini")
+        value = INISettings.GetIniString("Option", "PSheet", My.Application.Info.DirectoryPath & "\SetDefault.ini")
 
         ' Only "0" selects all sheets. Any other value, including a missing key, selects the
         ' active sheet.
-        If srt = "0" Then
+        If value = "0" Then
             RadioButton1.Checked = True
         Else
             RadioButton2.Checked = True
         End If
 
 
-        srt = INISettings.GetIniString("Option", "PBSuu", My.Application.Info.DirectoryPath & "\SetDefault.ini")
+        value = INISettings.GetIniString("Option", "PBSuu", My.Application.Info.DirectoryPath & "\SetDefault.ini")
         ' An empty or non-numeric PBSuu makes this line fail, so the copy count stays at 1. A
         ' number outside the control's range of 1 to 100 also fails here.
-        NumericUpDown1.Value = CDec(srt)
+        NumericUpDown1.Value = CDec(value)
 
 
-        srt = INISettings.GetIniString("Option", "PUnit", My.Application.Info.DirectoryPath & "\SetDefault.ini")
+        value = INISettings.GetIniString("Option", "PUnit", My.Application.Info.DirectoryPath & "\SetDefault.ini")
 
         ' For PUnit, PBack, PGrid and PZone, only "0" means off. A missing key turns the option
         ' on.
-        If srt = "0" Then
+        If value = "0" Then
             CheckBox1.Checked = False
         Else
             CheckBox1.Checked = True
         End If
 
-        srt = INISettings.GetIniString("Option", "PBack", My.Application.Info.DirectoryPath & "\SetDefault.ini")
+        value = INISettings.GetIniString("Option", "PBack", My.Application.Info.DirectoryPath & "\SetDefault.ini")
 
-        If srt = "0" Then
+        If value = "0" Then
             CheckBox2.Checked = False
         Else
             CheckBox2.Checked = True
         End If
 
 
-        srt = INISettings.GetIniString("Option", "PGrid", My.Application.Info.DirectoryPath & "\SetDefault.ini")
+        value = INISettings.GetIniString("Option", "PGrid", My.Application.Info.DirectoryPath & "\SetDefault.ini")
 
-        If srt = "0" Then
+        If value = "0" Then
             CheckBox5.Checked = False
         Else
             CheckBox5.Checked = True
         End If
 
 
-        srt = INISettings.GetIniString("Option", "PZone", My.Application.Info.DirectoryPath & "\SetDefault.ini")
+        value = INISettings.GetIniString("Option", "PZone", My.Application.Info.DirectoryPath & "\SetDefault.ini")
 
-        If srt = "0" Then
+        If value = "0" Then
             CheckBox7.Checked = False
         Else
             CheckBox7.Checked = True
@@ -268,8 +268,8 @@ Public Class MultiPrintSettingForm
 
     Private Sub ComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox7.SelectedIndexChanged, ComboBox6.SelectedIndexChanged, ComboBox5.SelectedIndexChanged, ComboBox4.SelectedIndexChanged, ComboBox3.SelectedIndexChanged, ComboBox2.SelectedIndexChanged, ComboBox1.SelectedIndexChanged
         Dim index As Short
-        Dim escPrn As PaperSource
-        Dim escPaper As PaperSize
+        Dim tray As PaperSource
+        Dim paper As PaperSize
         On Error Resume Next
 
         ' Tags "0" to "6" on the device combos are the row index into DevCombo, SizCombo and
@@ -288,12 +288,12 @@ Public Class MultiPrintSettingForm
         PrintDocument1.PrinterSettings.PrinterName = DevCombo(index).Text
 
 
-        For Each escPaper In PrintDocument1.PrinterSettings.PaperSizes
-            SizCombo(index).Items.Add(escPaper.PaperName)
+        For Each paper In PrintDocument1.PrinterSettings.PaperSizes
+            SizCombo(index).Items.Add(paper.PaperName)
         Next
 
-        For Each escPrn In PrintDocument1.PrinterSettings.PaperSources
-            TorCombo(index).Items.Add(escPrn.SourceName)
+        For Each tray In PrintDocument1.PrinterSettings.PaperSources
+            TorCombo(index).Items.Add(tray.SourceName)
         Next
 
 
