@@ -8,7 +8,7 @@ Public Class MultiPrintSettingForm
     ''' </summary>
     Private DevCombo(7) As Object
     Private SizCombo(7) As ComboBox
-    Private TorCombo(7) As Object
+    Private TrayCombo(7) As Object
     Public ReadSW As Boolean
 
     ''' <summary>
@@ -105,13 +105,13 @@ Public Class MultiPrintSettingForm
         ' form.
         On Error Resume Next
         'プリンター選択コンボボックスの設定項目登録
-        TorCombo(0) = ComboBox31
-        TorCombo(1) = ComboBox32
-        TorCombo(2) = ComboBox33
-        TorCombo(3) = ComboBox34
-        TorCombo(4) = ComboBox35
-        TorCombo(5) = ComboBox36
-        TorCombo(6) = ComboBox37
+        TrayCombo(0) = ComboBox31
+        TrayCombo(1) = ComboBox32
+        TrayCombo(2) = ComboBox33
+        TrayCombo(3) = ComboBox34
+        TrayCombo(4) = ComboBox35
+        TrayCombo(5) = ComboBox36
+        TrayCombo(6) = ComboBox37
         SizCombo(0) = ComboBox21
         SizCombo(1) = ComboBox22
         SizCombo(2) = ComboBox23
@@ -151,13 +151,13 @@ Public Class MultiPrintSettingForm
         SizCombo(5).Text = Trim(INISettings.GetIniString("Print", "A4PPaperSize", My.Application.Info.DirectoryPath & "\SetDefault.ini"))
         SizCombo(6).Text = Trim(INISettings.GetIniString("Print", "USERPaperSize", My.Application.Info.DirectoryPath & "\SetDefault.ini"))
         '初期給紙位置設定
-        TorCombo(0).Text = INISettings.GetIniString("Print", "A0PaperBin", My.Application.Info.DirectoryPath & "\SetDefault.ini")
-        TorCombo(1).Text = INISettings.GetIniString("Print", "A1PaperBin", My.Application.Info.DirectoryPath & "\SetDefault.ini")
-        TorCombo(2).Text = INISettings.GetIniString("Print", "A2PaperBin", My.Application.Info.DirectoryPath & "\SetDefault.ini")
-        TorCombo(3).Text = INISettings.GetIniString("Print", "A3PaperBin", My.Application.Info.DirectoryPath & "\SetDefault.ini")
-        TorCombo(4).Text = INISettings.GetIniString("Print", "A4PaperBin", My.Application.Info.DirectoryPath & "\SetDefault.ini")
-        TorCombo(5).Text = INISettings.GetIniString("Print", "A4PPaperBin", My.Application.Info.DirectoryPath & "\SetDefault.ini")
-        TorCombo(6).Text = INISettings.GetIniString("Print", "USERPaperBin", My.Application.Info.DirectoryPath & "\SetDefault.ini")
+        TrayCombo(0).Text = INISettings.GetIniString("Print", "A0PaperBin", My.Application.Info.DirectoryPath & "\SetDefault.ini")
+        TrayCombo(1).Text = INISettings.GetIniString("Print", "A1PaperBin", My.Application.Info.DirectoryPath & "\SetDefault.ini")
+        TrayCombo(2).Text = INISettings.GetIniString("Print", "A2PaperBin", My.Application.Info.DirectoryPath & "\SetDefault.ini")
+        TrayCombo(3).Text = INISettings.GetIniString("Print", "A3PaperBin", My.Application.Info.DirectoryPath & "\SetDefault.ini")
+        TrayCombo(4).Text = INISettings.GetIniString("Print", "A4PaperBin", My.Application.Info.DirectoryPath & "\SetDefault.ini")
+        TrayCombo(5).Text = INISettings.GetIniString("Print", "A4PPaperBin", My.Application.Info.DirectoryPath & "\SetDefault.ini")
+        TrayCombo(6).Text = INISettings.GetIniString("Print", "USERPaperBin", My.Application.Info.DirectoryPath & "\SetDefault.ini")
         '初期サイズ合わせ設定読み込み
         INISettings.HFit(0) = INISettings.GetIniString("Print", "A0Fit", My.Application.Info.DirectoryPath & "\SetDefault.ini")
         INISettings.HFit(1) = INISettings.GetIniString("Print", "A1Fit", My.Application.Info.DirectoryPath & "\SetDefault.ini")
@@ -273,15 +273,15 @@ Public Class MultiPrintSettingForm
         On Error Resume Next
 
         ' Tags "0" to "6" on the device combos are the row index into DevCombo, SizCombo and
-        ' TorCombo. Rows 0-3 are A0-A3, 4 is A4 landscape (A4 keys), 5 is A4 portrait (A4P keys)
+        ' TrayCombo. Rows 0-3 are A0-A3, 4 is A4 landscape (A4 keys), 5 is A4 portrait (A4P keys)
         ' and 6 is user size (USER keys).
         index = sender.Tag
         ' Changing the printer drops that row's size and tray choices, so a size or tray picked
         ' for the previous printer is not kept.
         SizCombo(index).Items.Clear()
         SizCombo(index).Text = ""
-        TorCombo(index).Items.Clear()
-        TorCombo(index).Text = ""
+        TrayCombo(index).Items.Clear()
+        TrayCombo(index).Text = ""
 
 
         ' The paper size and tray lists below are read from whichever printer this name selects.
@@ -293,7 +293,7 @@ Public Class MultiPrintSettingForm
         Next
 
         For Each tray In PrintDocument1.PrinterSettings.PaperSources
-            TorCombo(index).Items.Add(tray.SourceName)
+            TrayCombo(index).Items.Add(tray.SourceName)
         Next
 
 
@@ -332,13 +332,13 @@ Public Class MultiPrintSettingForm
         INISettings.WriteValueString("Print", "A4PPaperSize", SizCombo(5).Text, My.Application.Info.DirectoryPath & "\SetDefault.ini")
         INISettings.WriteValueString("Print", "USERPaperSize", SizCombo(6).Text, My.Application.Info.DirectoryPath & "\SetDefault.ini")
         '初期給紙位置設定
-        INISettings.WriteValueString("Print", "A0PaperBin", TorCombo(0).Text, My.Application.Info.DirectoryPath & "\SetDefault.ini")
-        INISettings.WriteValueString("Print", "A1PaperBin", TorCombo(1).Text, My.Application.Info.DirectoryPath & "\SetDefault.ini")
-        INISettings.WriteValueString("Print", "A2PaperBin", TorCombo(2).Text, My.Application.Info.DirectoryPath & "\SetDefault.ini")
-        INISettings.WriteValueString("Print", "A3PaperBin", TorCombo(3).Text, My.Application.Info.DirectoryPath & "\SetDefault.ini")
-        INISettings.WriteValueString("Print", "A4PaperBin", TorCombo(4).Text, My.Application.Info.DirectoryPath & "\SetDefault.ini")
-        INISettings.WriteValueString("Print", "A4PPaperBin", TorCombo(5).Text, My.Application.Info.DirectoryPath & "\SetDefault.ini")
-        INISettings.WriteValueString("Print", "USERPaperBin", TorCombo(6).Text, My.Application.Info.DirectoryPath & "\SetDefault.ini")
+        INISettings.WriteValueString("Print", "A0PaperBin", TrayCombo(0).Text, My.Application.Info.DirectoryPath & "\SetDefault.ini")
+        INISettings.WriteValueString("Print", "A1PaperBin", TrayCombo(1).Text, My.Application.Info.DirectoryPath & "\SetDefault.ini")
+        INISettings.WriteValueString("Print", "A2PaperBin", TrayCombo(2).Text, My.Application.Info.DirectoryPath & "\SetDefault.ini")
+        INISettings.WriteValueString("Print", "A3PaperBin", TrayCombo(3).Text, My.Application.Info.DirectoryPath & "\SetDefault.ini")
+        INISettings.WriteValueString("Print", "A4PaperBin", TrayCombo(4).Text, My.Application.Info.DirectoryPath & "\SetDefault.ini")
+        INISettings.WriteValueString("Print", "A4PPaperBin", TrayCombo(5).Text, My.Application.Info.DirectoryPath & "\SetDefault.ini")
+        INISettings.WriteValueString("Print", "USERPaperBin", TrayCombo(6).Text, My.Application.Info.DirectoryPath & "\SetDefault.ini")
         '拡張設定
         If RadioButton1.Checked = True Then
             INISettings.WriteValueString("Option", "PSheet", "0", My.Application.Info.DirectoryPath & "\SetDefault.ini")
