@@ -6,9 +6,9 @@ Public Class MultiPrintSettingForm
     ''' <summary>
     ''' Row arrays, indexed by the Tag value 0-6 that Load assigns.
     ''' </summary>
-    Private DevCombo(7) As Object
+    Private DevCombo(7) As ComboBox
     Private SizCombo(7) As ComboBox
-    Private TrayCombo(7) As Object
+    Private TrayCombo(7) As ComboBox
     Public ReadSW As Boolean
 
     ''' <summary>
