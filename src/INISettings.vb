@@ -9,7 +9,7 @@ Public Module INISettings
     Public HColor(6) As String
     Public HHq(6) As String
     Public HDr(6) As String
-    Public PUserSIze As String
+    Public PUserSize As String
 
     ''' <summary>
     ''' [section] の key の値を返す。ファイル、セクション、キーのどれかがなければ ""。

@@ -4,7 +4,7 @@ Imports System.Drawing.Printing
 ''' </summary>
 Public Class MultiPrintSettingForm
     ''' <summary>
-    ''' Row arrays, indexed by the Tag value 0-6 that Load assigns.
+    ''' Row arrays that Load fills, indexed by the row 0-6 that each row's controls hold in Tag.
     ''' </summary>
     Private DevCombo(7) As ComboBox
     Private SizCombo(7) As ComboBox
@@ -26,7 +26,7 @@ Public Class MultiPrintSettingForm
 
         ' Tag is the row index 0-6 stored as a string and converted to Short here. It picks both
         ' the dialog caption and the INISettings slot.
-        tag = sender.tag
+        tag = sender.Tag
         ' This form stays disabled while the page setup dialog is open and is re-enabled after
         ' ShowDialog returns.
         Enabled = False
@@ -58,7 +58,7 @@ Public Class MultiPrintSettingForm
         ' An empty scale, or one that is no number or lies outside the dialog's 1 to 1000, shows as
         ' 100 in the page dialog.
         If INISettings.HScale(tag) = "" Then
-            PForm.NumericUpDown1.value = 100
+            PForm.NumericUpDown1.Value = 100
         Else
             Try
                 PForm.NumericUpDown1.Value = CDec(INISettings.HScale(tag))
@@ -194,8 +194,8 @@ Public Class MultiPrintSettingForm
         INISettings.HDr(4) = INISettings.GetIniString("Print", "A4DraftEdge", My.Application.Info.DirectoryPath & "\SetDefault.ini")
         INISettings.HDr(5) = INISettings.GetIniString("Print", "A4PDraftEdge", My.Application.Info.DirectoryPath & "\SetDefault.ini")
         INISettings.HDr(6) = INISettings.GetIniString("Print", "USERDraftEdge", My.Application.Info.DirectoryPath & "\SetDefault.ini")
-        INISettings.PUserSIze = INISettings.GetIniString("Print", "PUser", My.Application.Info.DirectoryPath & "\SetDefault.ini")
-        If INISettings.PUserSIze = "" Then
+        INISettings.PUserSize = INISettings.GetIniString("Print", "PUser", My.Application.Info.DirectoryPath & "\SetDefault.ini")
+        If INISettings.PUserSize = "" Then
             '初期ユーザーサイズ設定
             TextBox1.Text = "524"
             TextBox2.Text = "500"
@@ -203,7 +203,7 @@ Public Class MultiPrintSettingForm
             Dim Siz() As String
             ' PUser is stored as "width*height". For example, "524*500" gives TextBox1 = 524 and
             ' TextBox2 = 500. Without a "*", Siz(1) fails and TextBox2 keeps its designer value.
-            Siz = Split(INISettings.PUserSIze, "*")
+            Siz = Split(INISettings.PUserSize, "*")
             TextBox1.Text = Siz(0)
             TextBox2.Text = Siz(1)
         End If
@@ -406,8 +406,8 @@ Public Class MultiPrintSettingForm
         INISettings.WriteValueString("Print", "USERDraftEdge", INISettings.HDr(6), My.Application.Info.DirectoryPath & "\SetDefault.ini")
         ' Saved as "width*height" from the two text boxes as typed, for example "524*500". This is
         ' the format Load splits on "*".
-        INISettings.PUserSIze = TextBox1.Text & "*" & TextBox2.Text
-        INISettings.WriteValueString("Print", "PUser", INISettings.PUserSIze, My.Application.Info.DirectoryPath & "\SetDefault.ini")
+        INISettings.PUserSize = TextBox1.Text & "*" & TextBox2.Text
+        INISettings.WriteValueString("Print", "PUser", INISettings.PUserSize, My.Application.Info.DirectoryPath & "\SetDefault.ini")
 
     End Sub
 
